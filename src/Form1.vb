@@ -22,12 +22,6 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        ' This runs only once at load, so a name cleared afterwards is written empty.
-        If pname.Text = "" Then
-            pname.Text = "Unknow soldier"
-
-        End If
-
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -35,6 +29,11 @@ Public Class Form1
         ' The path is relative, so the file lands in the current working directory, and any file
         ' already there is replaced.
         Dim writer As New StreamWriter("cfgbuilder.cfg")
+        ' An empty name is written as the default one.
+        If pname.Text = "" Then
+            pname.Text = "Unknow soldier"
+
+        End If
         writer.WriteLine("// Generated with Cod Personal Cfg Builder")
         writer.WriteLine("// www.cfgtools.example/codcfgbuilder")
         writer.WriteLine("")
@@ -75,6 +74,7 @@ Public Class Form1
         ' The NumericUpDown limits these values to whole numbers from 1 to 3.
         writer.WriteLine("seta picmic " & picmic.Text)
         writer.WriteLine("seta picmic2 " & picmic2.Text)
+        writer.WriteLine("seta r_gamma " & gamma.Text)
         If cg_shadows.Checked = checkedValue Then
             writer.WriteLine("seta cg_shadows 1")
         Else
@@ -102,8 +102,8 @@ Public Class Form1
         writer.WriteLine("// ***********")
         ' Each alias swaps demo_tog to the other one, so the bound key records on the first press
         ' and stops on the next.
-        writer.WriteLine("seta demo_start record; set demo_tog vstr demo_stop")
-        writer.WriteLine("seta demo_stop stoprecord; set demo_tog vstr demo_start")
+        writer.WriteLine("seta demo_start ""record; set demo_tog vstr demo_stop""")
+        writer.WriteLine("seta demo_stop ""stoprecord; set demo_tog vstr demo_start""")
         ' demo_tog must start at demo_start, or the first key press would stop a recording that
         ' never began.
         writer.WriteLine("seta demo_tog vstr demo_start")

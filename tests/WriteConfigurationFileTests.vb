@@ -40,6 +40,7 @@ Public Class WriteConfigurationFileTests
         Field(form, "sensitivity").Text = "7"
         CType(Field(form, "brass"), CheckBox).Checked = True
         CType(Field(form, "cg_marks"), CheckBox).Checked = False
+        Field(form, "gamma").Text = "2.5"
         Field(form, "demo").Text = "F9"
 
         Dim caption As String = Nothing
@@ -51,7 +52,14 @@ Public Class WriteConfigurationFileTests
         Assert.Contains("seta sensitivity 7", lines)
         Assert.Contains("seta cg_brass 1", lines)
         Assert.Contains("seta cg_marks 0", lines)
+        Assert.Contains("seta r_gamma 2.5", lines)
+        Assert.Contains("seta demo_start ""record; set demo_tog vstr demo_stop""", lines)
+        Assert.Contains("seta demo_stop ""stoprecord; set demo_tog vstr demo_start""", lines)
         Assert.Equal("bind F9 vstr demo_tog", lines(lines.Length - 1))
+
+        ' A name cleared after the window opened is written as the default one.
+        Field(form, "pname").Text = ""
+        Assert.Contains("seta name Unknow soldier", Write(form, caption))
         form.Close()
     End Sub
 
