@@ -25,7 +25,6 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim checkedValue As Boolean = True
         ' The path is relative, so the file lands in the current working directory, and any file
         ' already there is replaced.
         Dim writer As New StreamWriter("cfgbuilder.cfg")
@@ -51,22 +50,22 @@ Public Class Form1
         writer.WriteLine("//Video Settings")
         writer.WriteLine("// *************")
         writer.WriteLine("seta cg_fov " & fov.Text)
-        If brass.Checked = checkedValue Then
+        If brass.Checked Then
             writer.WriteLine("seta cg_brass 1")
         Else
             writer.WriteLine("seta cg_brass 0")
         End If
-        If cg_marks.Checked = checkedValue Then
+        If cg_marks.Checked Then
             writer.WriteLine("seta cg_marks 1")
         Else
             writer.WriteLine("seta cg_marks 0")
         End If
-        If cg_blood.Checked = checkedValue Then
+        If cg_blood.Checked Then
             writer.WriteLine("seta cg_blood 1")
         Else
             writer.WriteLine("seta cg_blood 0")
         End If
-        If cg_gibs.Checked = checkedValue Then
+        If cg_gibs.Checked Then
             writer.WriteLine("seta cg_gibs 1")
         Else
             writer.WriteLine("seta cg_gibs 0")
@@ -75,22 +74,22 @@ Public Class Form1
         writer.WriteLine("seta picmic " & picmic.Text)
         writer.WriteLine("seta picmic2 " & picmic2.Text)
         writer.WriteLine("seta r_gamma " & gamma.Text)
-        If cg_shadows.Checked = checkedValue Then
+        If cg_shadows.Checked Then
             writer.WriteLine("seta cg_shadows 1")
         Else
             writer.WriteLine("seta cg_shadows 0")
         End If
-        If cg_drawSun.Checked = checkedValue Then
+        If cg_drawSun.Checked Then
             writer.WriteLine("seta cg_drawSun 1")
         Else
             writer.WriteLine("seta cg_drawsun 0")
         End If
-        If m_filter.Checked = checkedValue Then
+        If m_filter.Checked Then
             writer.WriteLine("seta m_filter 1")
         Else
             writer.WriteLine("seta m_filter 0")
         End If
-        If fastsky.Checked = checkedValue Then
+        If fastsky.Checked Then
             writer.WriteLine("seta cg_fastsky 1")
         Else
             writer.WriteLine("seta cg_fastsky 0")
